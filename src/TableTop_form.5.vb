@@ -1,0 +1,4 @@
+Partial Public Class TableTop_form
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,11 @@
+Option Strict On
+Option Explicit On
+
+Partial Public Class TestWall_form
+	Inherits System.Windows.Forms.Form
+
+#Region " Windows Form Designer generated code "
+
+#End Region
+
+End Class
