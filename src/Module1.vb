@@ -3033,7 +3033,7 @@ Module Module1
         rs = Application.StartupPath
         fiArr = di.GetFiles("*.cfg")
         If fiArr.Length > 0 Then
-            CFGfilename = fiArr(0).ToString()
+            CFGfilename = fiArr(0).Name
             CFGfilename = rs & "\" & CFGfilename
         Else
             CFGfilename = rs & "\1924MMJ.cfg"
