@@ -3061,7 +3061,7 @@ Module Module1
         If cvalue = 0 Then cvalue = KnownColor.White
         CFGinfo = "Table Color :" & CInt(cvalue)
         SW.WriteLine(CFGinfo)
-        cvalue = TileColorLite.ToKnownColor()
+        cvalue = TileColorDark.ToKnownColor()
         If cvalue = 0 Then cvalue = KnownColor.Red
         CFGinfo = "Tile Color :" & CInt(cvalue)
         SW.WriteLine(CFGinfo)

@@ -92,9 +92,6 @@ Partial Public Class TableTop_form
         ' returns, and it puts the table back into the waiting state.
         GameLoop()
 
-        StartPoints_lstbx.Enabled = True
-        LimitPoints_lstbx.Enabled = True
-
         TheTable.BuildWall_btn.Hide()
         TheTable.Dice_pnl.Hide()
         TheTable.SICWOO_btn.Hide()
@@ -106,6 +103,8 @@ Partial Public Class TableTop_form
         NewGameReset()
         NewHandReset()
         ShuffleReset()
+        StartPoints_lstbx.Enabled = True
+        LimitPoints_lstbx.Enabled = True
         NewBtn_timer.Enabled = True
         NewBtn_timer.Start()
 

@@ -56,12 +56,12 @@ Partial Public Class TableTop_form
 
         Dim DragResult As DragDropEffects
         ' DoDragDrop blocks until the drag ends. While it runs, the DragEnter handlers of the
-        ' target labels set DropLabelIndex and the effect, so the result is Move only when a
+        ' target labels set DropLabelIndex and the effect, so the result is Copy only when a
         ' target accepted the tile.
-        DragResult = DragLabel.DoDragDrop(DragLabel.Name, DragDropEffects.Move)
+        DragResult = DragLabel.DoDragDrop(DragLabel.Name, DragDropEffects.Copy)
 
 
-        If DragResult = DragDropEffects.Move Then
+        If DragResult = DragDropEffects.Copy Then
 
             'DropLabelIndex = value determined during DragEnter processing
             Select Case DropLabelIndex
@@ -122,7 +122,7 @@ Partial Public Class TableTop_form
         If TileImage >= 31 And TileImage <= 38 Then Exit Sub 'dont allow flowers to be dragged
         If PlayersHand(0, DropLabelIndex) > 0 Then Exit Sub ' dont allow a tile to be placed on top of another
 
-        e.Effect = DragDropEffects.Move
+        e.Effect = DragDropEffects.Copy
         Return
 
     End Sub
@@ -182,7 +182,7 @@ Partial Public Class TableTop_form
         If TileImage >= 39 Then Exit Sub
         If PlayersHand(0, DropLabelIndex) > 0 Then Exit Sub ' dont allow swap with pre-set task tiles
 
-        e.Effect = DragDropEffects.Move
+        e.Effect = DragDropEffects.Copy
         'Allow flower to be dropped on the players discard platform
         FSTilePlacedFlag = True
         Return
