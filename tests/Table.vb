@@ -1,6 +1,9 @@
 Imports System.Reflection
 Imports System.Threading
 
+' The program has one thread for its forms, so the tests take turns on it.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Starts the program once through Module1.Main on a thread of its own, as a user starts it, and
 ''' runs each test's steps on that thread, inside the DoEvents loop that the game runs in.
@@ -56,4 +59,46 @@ Module Table
     Function Handler(ByVal Name As String, ByVal ParamArray Args() As Object) As Object
         Return GetType(TableTop_form).GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(TheTable, Args)
     End Function
+
+    ''' <summary>
+    ''' Waits, on the test's thread, until Check (run on the program's thread) holds.
+    ''' </summary>
+    Sub WaitFor(ByVal Check As Func(Of Boolean), Optional ByVal Seconds As Integer = 20)
+        Dim Until As Date = Now.AddSeconds(Seconds)
+        Do Until CBool(TheTable.Invoke(Check))
+            Assert.True(Now < Until, "timed out")
+            Thread.Sleep(50)
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' The tile numbers 1..120 of a face 1..30 (four copies, Copy 1..4).
+    ''' </summary>
+    Function Tile(ByVal Face As Integer, Optional ByVal Copy As Integer = 1) As Integer
+        Return (Face - 1) * 4 + Copy
+    End Function
+
+    ''' <summary>
+    ''' A new game's first hand with a shuffled wall and empty racks, as the game loop sets it up.
+    ''' </summary>
+    Sub NewHand()
+        GameCounter = 1
+        NewGameReset()
+        NewHandReset()
+        ShuffleReset()
+        TheWall = Shuffle()
+    End Sub
+
+    ''' <summary>
+    ''' Puts Tiles in the concealed slots of Rack from slot 1 and sets its count.
+    ''' </summary>
+    Sub SetHand(ByVal Rack As Integer, ByVal Count As Integer, ByVal ParamArray Tiles() As Integer)
+        For p As Integer = 1 To 40
+            PlayersHand(Rack, p) = 0
+        Next
+        For p As Integer = 0 To Tiles.Length - 1
+            PlayersHand(Rack, p + 1) = Tiles(p)
+        Next
+        PlayersHand(Rack, 0) = Count
+    End Sub
 End Module
