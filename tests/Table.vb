@@ -79,7 +79,7 @@ Module Table
     End Function
 
     ''' <summary>
-    ''' A new game's first hand with a shuffled wall and empty racks, as the game loop sets it up.
+    ''' A new game's first hand dealt from a shuffled wall, as the game loop and BreakWall set it up.
     ''' </summary>
     Sub NewHand()
         GameCounter = 1
@@ -87,6 +87,8 @@ Module Table
         NewHandReset()
         ShuffleReset()
         TheWall = Shuffle()
+        DealTiles()
+        TheTable.ShowHand(4)
     End Sub
 
     ''' <summary>
