@@ -10,7 +10,7 @@ Public Class GameTests
     ''' </summary>
     <Fact>
     Public Sub NewGameBuildsRollsAndDeals()
-        Dim Game As IAsyncResult = Table.Post(Sub() TheTable.NewGame_btn.PerformClick())
+        Dim Game As Threading.WaitHandle = Table.Post(Sub() Handler("NewGame_btn_Click", TheTable.NewGame_btn, EventArgs.Empty))
         WaitFor(Function() TheTable.BuildWall_btn.Visible)
         Click(TheTable.BuildWall_btn)
         WaitFor(Function() TheTable.WallRoll_btn.Enabled AndAlso WallBuiltFlag)
@@ -37,7 +37,7 @@ Public Class GameTests
         Click(TheTable.QuitGame_btn)
         WaitFor(Function() TheTable.BuildWall_btn.Visible)
         Click(TheTable.QuitGame_btn)
-        Assert.True(Game.AsyncWaitHandle.WaitOne(20000))
+        Assert.True(Game.WaitOne(20000))
     End Sub
 
     ''' <summary>
@@ -46,7 +46,7 @@ Public Class GameTests
     ''' </summary>
     <Fact>
     Public Sub QuitEndsRoundThenGameThenProgram()
-        Dim Game As IAsyncResult = Table.Post(Sub() TheTable.NewGame_btn.PerformClick())
+        Dim Game As Threading.WaitHandle = Table.Post(Sub() Handler("NewGame_btn_Click", TheTable.NewGame_btn, EventArgs.Empty))
         WaitFor(Function() TheTable.BuildWall_btn.Visible)
         Click(TheTable.BuildWall_btn)
         WaitFor(Function() TheTable.WallRoll_btn.Enabled AndAlso TheTable.QuitGame_btn.Text = "Quit Round")
@@ -58,7 +58,7 @@ Public Class GameTests
                       Assert.False(TheTable.StartPoints_lstbx.Enabled)
                   End Sub)
         Click(TheTable.QuitGame_btn)
-        Assert.True(Game.AsyncWaitHandle.WaitOne(20000))
+        Assert.True(Game.WaitOne(20000))
         Table.Run(Sub()
                       Assert.True(TheTable.Info_txt.Text.Contains("Game Over!"))
                       Assert.Equal("Quit Program", TheTable.QuitGame_btn.Text)

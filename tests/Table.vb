@@ -6,11 +6,21 @@ Imports System.Threading
 
 ''' <summary>
 ''' Starts the program once through Module1.Main on a thread of its own, as a user starts it, and
-''' runs each test's steps on that thread, inside the DoEvents loop that the game runs in.
+''' runs each test's steps on that thread, inside the DoEvents loops that the game runs in.
 ''' </summary>
 Module Table
     Private ReadOnly StartLock As New Object
     Private Started As Boolean
+    Private ReadOnly Queue As New Concurrent.ConcurrentQueue(Of Steps)
+
+    ''' <summary>
+    ''' Steps queued for the program's thread, and when they are done.
+    ''' </summary>
+    Private Class Steps
+        Public Work As Action
+        Public Done As New ManualResetEvent(False)
+        Public Failure As Exception
+    End Class
 
     Sub Start()
         SyncLock StartLock
@@ -19,38 +29,64 @@ Module Table
             For Each OldFile As String In IO.Directory.GetFiles(Application.StartupPath, "*.cfg")
                 IO.File.Delete(OldFile)
             Next
-            Dim Ready As New ManualResetEvent(False)
             Dim UiThread As New Thread(Sub()
-                                           ' Module1 and its forms are made on this thread.
-                                           AppExitFlag = False
-                                           Ready.Set()
+                                           ' Module1 and its forms are made on this thread. The timers run
+                                           ' the queued steps inside Main's DoEvents loops; a timer does
+                                           ' not tick while its own Tick runs, so three allow steps within
+                                           ' steps.
+                                           For Each Pump As Windows.Forms.Timer In {New Windows.Forms.Timer, New Windows.Forms.Timer, New Windows.Forms.Timer}
+                                               Pump.Interval = 10
+                                               AddHandler Pump.Tick, AddressOf RunQueued
+                                               Pump.Start()
+                                           Next
                                            Module1.Main()
                                        End Sub)
             UiThread.SetApartmentState(ApartmentState.STA)
             UiThread.IsBackground = True
             UiThread.Start()
-            Ready.WaitOne()
-            Do Until TheTable.IsHandleCreated AndAlso TheTable.Visible
-                Thread.Sleep(50)
-            Loop
             Started = True
+            Dim Shown As Boolean
+            Do Until Shown
+                Thread.Sleep(50)
+                Dim Check As Steps = New Steps With {.Work = Sub() Shown = TheTable.Visible}
+                Queue.Enqueue(Check)
+                Check.Done.WaitOne()
+            Loop
         End SyncLock
     End Sub
 
-    ''' <summary>
-    ''' Runs Steps on the program's thread and waits until they are done.
-    ''' </summary>
-    Sub Run(ByVal Steps As Action)
+    Private Sub RunQueued(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Queued As Steps = Nothing
+        If Not Queue.TryDequeue(Queued) Then Return
+        Try
+            Queued.Work()
+        Catch ex As Exception
+            Queued.Failure = ex
+        End Try
+        Queued.Done.Set()
+    End Sub
+
+    Private Function Enqueue(ByVal Work As Action) As Steps
         Start()
-        TheTable.Invoke(Steps)
+        Dim Queued As New Steps With {.Work = Work}
+        Queue.Enqueue(Queued)
+        Return Queued
+    End Function
+
+    ''' <summary>
+    ''' Runs Work on the program's thread and waits until it is done.
+    ''' </summary>
+    Sub Run(ByVal Work As Action)
+        Dim Queued As Steps = Enqueue(Work)
+        Queued.Done.WaitOne()
+        If Queued.Failure IsNot Nothing Then Throw New Exception(Queued.Failure.ToString(), Queued.Failure)
     End Sub
 
     ''' <summary>
-    ''' Starts Steps on the program's thread without waiting, for steps that wait on the game loop.
+    ''' Starts Work on the program's thread without waiting, for steps that wait on the game loop.
     ''' </summary>
-    Function Post(ByVal Steps As Action) As IAsyncResult
-        Start()
-        Return TheTable.BeginInvoke(Steps)
+    Function Post(ByVal Work As Action) As WaitHandle
+        Return Enqueue(Work).Done
     End Function
 
     ''' <summary>
@@ -65,7 +101,10 @@ Module Table
     ''' </summary>
     Sub WaitFor(ByVal Check As Func(Of Boolean), Optional ByVal Seconds As Integer = 20)
         Dim Until As Date = Now.AddSeconds(Seconds)
-        Do Until CBool(TheTable.Invoke(Check))
+        Dim Holds As Boolean
+        Do
+            Run(Sub() Holds = Check())
+            If Holds Then Return
             Assert.True(Now < Until, "timed out")
             Thread.Sleep(50)
         Loop
