@@ -1005,6 +1005,8 @@ Module Module1
         SicWooTile = 0
         SicWooTileType = 0
         LastWallTileFlag = False
+        LastDrawTileFlag = False
+        LastLooseTileFlag = False
         SicWooOnDeal = False
         SicWooOnDiscard = False
         SicWooEastDiscard = False
