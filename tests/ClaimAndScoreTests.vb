@@ -1,4 +1,7 @@
 Public Class ClaimAndScoreTests
+    ' A chow, three pungs and a pair, with the winning tile in slot 14.
+    Private Shared ReadOnly WonHand() As Integer = {Tile(1), Tile(2), Tile(3), Tile(14, 1), Tile(14, 2), Tile(14, 3), Tile(25, 1), Tile(25, 2), Tile(25, 3), Tile(28, 1), Tile(28, 2), Tile(28, 3), Tile(30, 1), Tile(30, 2)}
+
     Private Shared Function Tag(ByVal Rack As Integer, ByVal Group As Integer) As String
         Return PlayersGroups(Rack, Group).Substring(0, 4)
     End Function
@@ -46,14 +49,17 @@ Public Class ClaimAndScoreTests
 
     ''' <summary>
     ''' The winner's groups are set and scored, and each of the four totals changes by what
-    ''' PayPoints' case for East winning as East computes; the score box shows the round.
+    ''' PayPoints' case for East winning as East computes from all four scores, the losers' groups
+    ''' counted; the score box shows the round.
     ''' </summary>
     <Fact>
     Public Sub WonHandIsSetScoredAndPaid()
         Table.Run(Sub()
                       NewHand()
                       HandWinner = 0
-                      SetHand(0, 13, Tile(1), Tile(2), Tile(3), Tile(14, 1), Tile(14, 2), Tile(14, 3), Tile(25, 1), Tile(25, 2), Tile(25, 3), Tile(28, 1), Tile(28, 2), Tile(28, 3), Tile(30, 1), Tile(30, 2))
+                      SetHand(0, 13, WonHand)
+                      SetHand(1, 13, Tile(29, 1), Tile(29, 2), Tile(29, 3), Tile(5, 1), Tile(5, 2), Tile(5, 3))
+                      SetHand(2, 13, Tile(6, 1), Tile(6, 2), Tile(6, 3))
                       ScoreHand_Winner(0)
                       Dim Tags As New List(Of String)
                       For g As Integer = 1 To 5
@@ -67,6 +73,7 @@ Public Class ClaimAndScoreTests
                       Dim E As Integer = PlayersScores(0, 1) \ 2
                       Dim S As Integer = PlayersScores(1, 1), W As Integer = PlayersScores(2, 1), N As Integer = PlayersScores(3, 1)
                       Assert.True(E > 0)
+                      Assert.True(S > W And W > N)
                       Assert.Equal(StartingPoints + 6 * E, PlayersPoints(0, 1))
                       Assert.Equal(StartingPoints - 2 * E + (S - W) + (S - N), PlayersPoints(1, 1))
                       Assert.Equal(StartingPoints - 2 * E - (S - W) + (W - N), PlayersPoints(2, 1))
@@ -76,10 +83,16 @@ Public Class ClaimAndScoreTests
                   End Sub)
     End Sub
 
+    ''' <summary>
+    ''' A dead hand scores nothing, even with a winning hand on the table.
+    ''' </summary>
     <Fact>
     Public Sub DeadHandScoresNothing()
         Table.Run(Sub()
                       NewHand()
+                      HandWinner = 0
+                      SetHand(0, 13, WonHand)
+                      ScoreHand_Winner(0)
                       DeadHandFlag = True
                       Handler("SCORE_btn_Click", TheTable.SCORE_btn, EventArgs.Empty)
                       For Rack As Integer = 0 To 3

@@ -33,7 +33,9 @@ Module Table
                                            ' Module1 and its forms are made on this thread. The timers run
                                            ' the queued steps inside Main's DoEvents loops; a timer does
                                            ' not tick while its own Tick runs, so three allow steps within
-                                           ' steps.
+                                           ' steps. DoEvents first gives the thread its message queue;
+                                           ' under Mono, timers started before it may never tick.
+                                           Application.DoEvents()
                                            For Each Pump As Windows.Forms.Timer In {New Windows.Forms.Timer, New Windows.Forms.Timer, New Windows.Forms.Timer}
                                                Pump.Interval = 10
                                                AddHandler Pump.Tick, AddressOf RunQueued
@@ -78,7 +80,7 @@ Module Table
     ''' </summary>
     Sub Run(ByVal Work As Action)
         Dim Queued As Steps = Enqueue(Work)
-        Queued.Done.WaitOne()
+        Assert.True(Queued.Done.WaitOne(60000), "a step did not finish")
         If Queued.Failure IsNot Nothing Then Throw New Exception(Queued.Failure.ToString(), Queued.Failure)
     End Sub
 
