@@ -2,6 +2,16 @@ Public Class ClaimAndScoreTests
     ' A chow, three pungs and a pair, with the winning tile in slot 14.
     Private Shared ReadOnly WonHand() As Integer = {Tile(1), Tile(2), Tile(3), Tile(14, 1), Tile(14, 2), Tile(14, 3), Tile(25, 1), Tile(25, 2), Tile(25, 3), Tile(28, 1), Tile(28, 2), Tile(28, 3), Tile(30, 1), Tile(30, 2)}
 
+    ''' <summary>
+    ''' A new hand in which East holds WonHand as the winner and its groups are set.
+    ''' </summary>
+    Private Shared Sub EastWinsWithWonHand()
+        NewHand()
+        HandWinner = 0
+        SetHand(0, 13, WonHand)
+        ScoreHand_Winner(0)
+    End Sub
+
     Private Shared Function Tag(ByVal Rack As Integer, ByVal Group As Integer) As String
         Return PlayersGroups(Rack, Group).Substring(0, 4)
     End Function
@@ -55,12 +65,9 @@ Public Class ClaimAndScoreTests
     <Fact>
     Public Sub WonHandIsSetScoredAndPaid()
         Table.Run(Sub()
-                      NewHand()
-                      HandWinner = 0
-                      SetHand(0, 13, WonHand)
+                      EastWinsWithWonHand()
                       SetHand(1, 13, Tile(29, 1), Tile(29, 2), Tile(29, 3), Tile(5, 1), Tile(5, 2), Tile(5, 3))
                       SetHand(2, 13, Tile(6, 1), Tile(6, 2), Tile(6, 3))
-                      ScoreHand_Winner(0)
                       Dim Tags As New List(Of String)
                       For g As Integer = 1 To 5
                           Tags.Add(Tag(0, g))
@@ -89,10 +96,7 @@ Public Class ClaimAndScoreTests
     <Fact>
     Public Sub DeadHandScoresNothing()
         Table.Run(Sub()
-                      NewHand()
-                      HandWinner = 0
-                      SetHand(0, 13, WonHand)
-                      ScoreHand_Winner(0)
+                      EastWinsWithWonHand()
                       DeadHandFlag = True
                       Handler("SCORE_btn_Click", TheTable.SCORE_btn, EventArgs.Empty)
                       For Rack As Integer = 0 To 3

@@ -1,18 +1,25 @@
 Public Class GameTests
-    Private Shared ReadOnly NoArgs As EventArgs = EventArgs.Empty
-
     Private Shared Sub Click(ByVal Button As Button)
         Table.Run(Sub() Button.PerformClick())
     End Sub
+
+    ''' <summary>
+    ''' Starts the game loop with New Game and clicks Build Wall; the handle is set when the loop
+    ''' ends.
+    ''' </summary>
+    Private Shared Function NewGameBuildWall() As Threading.WaitHandle
+        Dim Game As Threading.WaitHandle = Table.Post(Sub() Handler("NewGame_btn_Click", TheTable.NewGame_btn, EventArgs.Empty))
+        WaitFor(Function() TheTable.BuildWall_btn.Visible)
+        Click(TheTable.BuildWall_btn)
+        Return Game
+    End Function
 
     ''' <summary>
     ''' New Game runs the game loop; Build Wall, ROLL and OK deal the hand.
     ''' </summary>
     <Fact>
     Public Sub NewGameBuildsRollsAndDeals()
-        Dim Game As Threading.WaitHandle = Table.Post(Sub() Handler("NewGame_btn_Click", TheTable.NewGame_btn, EventArgs.Empty))
-        WaitFor(Function() TheTable.BuildWall_btn.Visible)
-        Click(TheTable.BuildWall_btn)
+        Dim Game As Threading.WaitHandle = NewGameBuildWall()
         WaitFor(Function() TheTable.WallRoll_btn.Enabled AndAlso WallBuiltFlag)
         Click(TheTable.WallRoll_btn)
         Table.Run(Sub()
@@ -46,9 +53,7 @@ Public Class GameTests
     ''' </summary>
     <Fact>
     Public Sub QuitEndsRoundThenGameThenProgram()
-        Dim Game As Threading.WaitHandle = Table.Post(Sub() Handler("NewGame_btn_Click", TheTable.NewGame_btn, EventArgs.Empty))
-        WaitFor(Function() TheTable.BuildWall_btn.Visible)
-        Click(TheTable.BuildWall_btn)
+        Dim Game As Threading.WaitHandle = NewGameBuildWall()
         WaitFor(Function() TheTable.WallRoll_btn.Enabled AndAlso TheTable.QuitGame_btn.Text = "Quit Round")
         Click(TheTable.QuitGame_btn)
         WaitFor(Function() TheTable.BuildWall_btn.Visible)

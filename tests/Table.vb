@@ -50,9 +50,7 @@ Module Table
             Dim Shown As Boolean
             Do Until Shown
                 Thread.Sleep(50)
-                Dim Check As Steps = New Steps With {.Work = Sub() Shown = TheTable.Visible}
-                Queue.Enqueue(Check)
-                Check.Done.WaitOne()
+                Run(Sub() Shown = TheTable.Visible)
             Loop
         End SyncLock
     End Sub
