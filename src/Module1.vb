@@ -1609,7 +1609,7 @@ Module Module1
         Next
         ShiftTilesLeft(TPlayer, DLoc)
         DropDiscardInPile(TPlayer, TTile)
-        TheTable.Discard_txt.Text = WindNames(TPlayer)
+        TheTable.Discard_txt.Text = WindNames(PlayersWind(TPlayer))
     End Sub
     Function CheckDiscard(ByVal TPlayer As Integer, ByVal TTile As Integer, ByVal FPlayer As Integer) As Integer()
         Dim HandReply(4) As Integer                             'TP Reply Array
@@ -2275,7 +2275,7 @@ Module Module1
         If ListCnt = 0 And ChowFlag = False Then
             For p = 1 To PlayersHand(TPlayer, 0) + 1
                 If eHand(p) <> "" And eHand(p).Length > 5 Then
-                    If eHand(p).Substring(0, 6) = "CHOW-D" And tHand(p) <> Dtile Then
+                    If eHand(p) Like "CHOW*-D*" And tHand(p) <> Dtile Then
                         ListCnt = ListCnt + 1
                         dList(p) = tHand(p)
                     End If

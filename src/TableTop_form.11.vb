@@ -805,7 +805,7 @@ NEXTDRAW:
                     TheTable.LOOSE_lbl.ForeColor = TextColor
                     TheTable.Discard_lbl.ForeColor = TextColor
                     NewDiscardFlag = False
-                    TheTable.Discard_txt.Text = WindNames(0)
+                    TheTable.Discard_txt.Text = WindNames(PlayersWind(0))
                     ' The human discard is offered to the other seats at the top of the hand loop.
                     Continue Do
 

@@ -303,17 +303,17 @@ Partial Public Class TableTop_form
         ' Tiles 1 to 4 are listed explicitly so that both values stay inside 1..72.
         Select Case Tile
             Case 1
-                P1 = 71
-                P2 = 69
-            Case 2
                 P1 = 72
                 P2 = 70
-            Case 3
+            Case 2
                 P1 = 1
                 P2 = 71
-            Case 4
+            Case 3
                 P1 = 2
                 P2 = 72
+            Case 4
+                P1 = 3
+                P2 = 1
             Case Else
                 P1 = Tile - 1
                 P2 = Tile - 3
@@ -679,9 +679,10 @@ Partial Public Class TableTop_form
         ' target's DragEnter or DragDrop handler.
         DragResults = LOOSE_lbl.DoDragDrop(LOOSE_lbl.Name, DragDropEffects.Copy)
 
-        ' Any target below 15 accepts a loose tile, including 0 from the discard area.
+        ' Only an empty rack slot takes a loose tile, not the discard area or a slot in use.
         If DragResults = DragDropEffects.Copy _
-                And DropLabelIndex < 15 Then
+                And DropLabelIndex > 0 And DropLabelIndex < 15 _
+                And PlayersHand(0, DropLabelIndex) = 0 Then
             PlayersHand(0, DropLabelIndex) = GetNextLooseTileIndex()
             ShowHand(0)
         End If
@@ -697,8 +698,8 @@ Partial Public Class TableTop_form
 
         If DragResults = DragDropEffects.Copy _
                     And DropLabelIndex = PlayersHand(0, 0) + 1 Then
-            DragLabelIndex = GetNextDrawTile()
-            PlayersHand(0, DropLabelIndex) = DragLabelIndex
+            Dim DrawTile As Integer = GetNextDrawTile()
+            PlayersHand(0, DropLabelIndex) = DrawTile
             ShowHand(0)
         End If
 

@@ -76,6 +76,12 @@ ScoreHands:
             GroupCount = 0
             PairCount = 0
             BiggerTriplets = 0
+            FourWind = 0
+            MinorWinds = 0
+            MinorDragons = 0
+            WorldsEnd = 0
+            PairDragon = 0
+            PairWindPrivate = 0
             AllowFreakHand = True
             ExceedPointsFlag = False
             DoublesFlag = False
@@ -480,7 +486,8 @@ ScoreHands:
                 GroupScore += SicWooScore
                 PlayerScore += GroupScore
 
-                If PlayerScore = 0 And SicWooScore = 0 Then
+                ' Only the 20 for the hand itself and no tile bonus: the groups scored nothing.
+                If PlayerScore = 20 And SicWooScore = 0 Then
                     GroupDoubles += 1
                     InfoRichTextBox.AppendText(" Scoreless, +1 Double" & vbCrLf)
                 End If

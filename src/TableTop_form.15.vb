@@ -410,43 +410,51 @@ Partial Public Class TableTop_form
       Dim NameOfFile As String = OpenFileDialog1.FileName
       'Load values from SAV file:
       myStream = New System.IO.StreamReader(NameOfFile)
-      S = myStream.ReadLine() 'Saved Game Name
-      S = myStream.ReadLine() 'File Date
-      S = myStream.ReadLine() 'Blank Line
-      ' Each value line is split on ':' and the part after the first colon is read with CInt. A
-      ' missing colon or a non-number fails here.
-      S = myStream.ReadLine() 'GameCounter:1
-      N = S.Split(New Char() {":"c})
-      GameCounter = CInt(N(1))
-      S = myStream.ReadLine() 'East Wind:1
-      N = S.Split(New Char() {":"c})
-      EastWindPlayer = CInt(N(1))
-      S = myStream.ReadLine() 'East Rack:0
-      N = S.Split(New Char() {":"c})
-      PlayersWind(0) = CInt(N(1))
-      S = myStream.ReadLine() 'South Rack:1
-      N = S.Split(New Char() {":"c})
-      PlayersWind(1) = CInt(N(1))
-      S = myStream.ReadLine() 'West Rack:2
-      N = S.Split(New Char() {":"c})
-      PlayersWind(2) = CInt(N(1))
-      S = myStream.ReadLine() 'North Rack:3
-      N = S.Split(New Char() {":"c})
-      PlayersWind(3) = CInt(N(1))
-      S = myStream.ReadLine() 'East Points:7
-      N = S.Split(New Char() {":"c})
-      ' GameCounter has to be read before these lines, because it picks the column.
-      PlayersPoints(0, GameCounter - 1) = CInt(N(1))
-      S = myStream.ReadLine() 'South Points:4
-      N = S.Split(New Char() {":"c})
-      PlayersPoints(1, GameCounter - 1) = CInt(N(1))
-      S = myStream.ReadLine() 'West Points:-7
-      N = S.Split(New Char() {":"c})
-      PlayersPoints(2, GameCounter - 1) = CInt(N(1))
-      S = myStream.ReadLine() 'North Points:-4
-      N = S.Split(New Char() {":"c})
-      PlayersPoints(3, GameCounter - 1) = CInt(N(1))
-      myStream.Close()
+      Try
+        S = myStream.ReadLine() 'Saved Game Name
+        S = myStream.ReadLine() 'File Date
+        S = myStream.ReadLine() 'Blank Line
+        ' Each value line is split on ':' and the part after the first colon is read with CInt. A
+        ' missing colon or a non-number fails here.
+        S = myStream.ReadLine() 'GameCounter:1
+        N = S.Split(New Char() {":"c})
+        GameCounter = CInt(N(1))
+        S = myStream.ReadLine() 'East Wind:1
+        N = S.Split(New Char() {":"c})
+        EastWindPlayer = CInt(N(1))
+        S = myStream.ReadLine() 'East Rack:0
+        N = S.Split(New Char() {":"c})
+        PlayersWind(0) = CInt(N(1))
+        S = myStream.ReadLine() 'South Rack:1
+        N = S.Split(New Char() {":"c})
+        PlayersWind(1) = CInt(N(1))
+        S = myStream.ReadLine() 'West Rack:2
+        N = S.Split(New Char() {":"c})
+        PlayersWind(2) = CInt(N(1))
+        S = myStream.ReadLine() 'North Rack:3
+        N = S.Split(New Char() {":"c})
+        PlayersWind(3) = CInt(N(1))
+        S = myStream.ReadLine() 'East Points:7
+        N = S.Split(New Char() {":"c})
+        ' GameCounter has to be read before these lines, because it picks the column.
+        PlayersPoints(0, GameCounter - 1) = CInt(N(1))
+        S = myStream.ReadLine() 'South Points:4
+        N = S.Split(New Char() {":"c})
+        PlayersPoints(1, GameCounter - 1) = CInt(N(1))
+        S = myStream.ReadLine() 'West Points:-7
+        N = S.Split(New Char() {":"c})
+        PlayersPoints(2, GameCounter - 1) = CInt(N(1))
+        S = myStream.ReadLine() 'North Points:-4
+        N = S.Split(New Char() {":"c})
+        PlayersPoints(3, GameCounter - 1) = CInt(N(1))
+      Catch
+        ' Not a saved game: the New Game that follows starts afresh.
+        SavedGameFlag = False
+        TheTable.Info_txt.Text = "Saved Game Not Loaded"
+        Exit Sub
+      Finally
+        myStream.Close()
+      End Try
 
       'Inform player a game has been loaded
       TheTable.NewGame_btn.Text = "Start Game"
@@ -512,16 +520,18 @@ Partial Public Class TableTop_form
     Dim s As Size = Me.ClientSize()
     ' The bitmap matches the form's client area, and the same size is used when it is drawn on the
     ' page.
+    If MemoryImage IsNot Nothing Then MemoryImage.Dispose()
     MemoryImage = New Bitmap(s.Width, s.Height, myGraphics)
     Dim memoryGraphics As Graphics = Graphics.FromImage(MemoryImage)
     Dim bb As New BitBlaster
     Dim dc1 As IntPtr = myGraphics.GetHdc
     Dim dc2 As IntPtr = memoryGraphics.GetHdc
     bb.BitBangBitMap(dc2, s.Width, s.Height, dc1)
-    ' Both device contexts are released after the copy, before either Graphics object is used
-    ' again.
+    ' Both device contexts are released after the copy, and then both Graphics objects.
     myGraphics.ReleaseHdc(dc1)
     memoryGraphics.ReleaseHdc(dc2)
+    myGraphics.Dispose()
+    memoryGraphics.Dispose()
   End Sub
 
   Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, _
@@ -537,7 +547,7 @@ Partial Public Class TableTop_form
     ' The whole table fits on a single page.
     e.HasMorePages = False
     ' Each print also writes the bitmap to the startup folder, overwriting the previous file.
-    MemoryImage.Save(Application.StartupPath + "\MMJScreenDump.bmp")
+    MemoryImage.Save(Application.StartupPath + "\MMJScreenDump.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
 
   End Sub
 

@@ -38,6 +38,7 @@ Partial Public Class TestWall_form
 
             'Add the Image to the Temp Gaphic
             TempGraphic.DrawImage(TempImage, 0, 0, 25, 40)  'Draw the Tile into the ImageList from the Current Poistion
+            TempGraphic.Dispose()
         Next
     End Sub
 
@@ -262,6 +263,7 @@ Partial Public Class TestWall_form
 
         'Add the Image to the Temp Gaphic
         TempGraphic.DrawImage(TempImage, 0, 0, 25, 40)  'Draw the Tile into the ImageList from the Current Poistion
+        TempGraphic.Dispose()
 
         'Old Tile
         TempGraphic = System.Drawing.Graphics.FromHwnd(TempLabel2.Handle)
@@ -269,6 +271,7 @@ Partial Public Class TestWall_form
 
         'Add the Image to the Temp Gaphic
         TempGraphic.DrawImage(TempImage, 0, 0, 25, 40)  'Draw the Tile into the ImageList from the Current Poistion
+        TempGraphic.Dispose()
 
         ' Puts selection back on the first slot, so the next tile clicked starts a new pair.
         RadioButton1.Checked = True 'Ready to Select the New Tile

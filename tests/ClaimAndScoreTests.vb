@@ -91,6 +91,24 @@ Public Class ClaimAndScoreTests
     End Sub
 
     ''' <summary>
+    ''' A winning hand of chows and a middle pair scores only its 20 and gets the scoreless double.
+    ''' </summary>
+    <Fact>
+    Public Sub ScorelessWinningHandGetsADouble()
+        Table.Run(Sub()
+                      NewHand()
+                      HandWinner = 0
+                      SetHand(0, 13, Tile(2), Tile(3), Tile(4), Tile(5), Tile(6), Tile(7), Tile(11), Tile(12), Tile(13), Tile(20), Tile(21), Tile(22), Tile(15, 1), Tile(15, 2))
+                      ScoreHand_Winner(0)
+                      TheTable.Info_txt.Clear()
+                      Handler("SCORE_btn_Click", TheTable.SCORE_btn, EventArgs.Empty)
+                      Dim Winner As String = TheTable.Info_txt.Text.Split({"Player(1)"}, StringSplitOptions.None)(0)
+                      Assert.Contains("Sic Woo Pts=20", Winner)
+                      Assert.Contains("Scoreless, +1 Double", Winner)
+                  End Sub)
+    End Sub
+
+    ''' <summary>
     ''' A dead hand scores nothing, even with a winning hand on the table.
     ''' </summary>
     <Fact>

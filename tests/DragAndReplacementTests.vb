@@ -39,6 +39,32 @@ Public Class DragAndReplacementTests
                   End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The loose tile dragged with the mouse stays on the wall when let go on a slot in use, after a
+    ''' rack drag, or on the discard area, and goes into an empty slot.
+    ''' </summary>
+    <Fact>
+    Public Sub LooseTileGoesOnlyIntoAnEmptySlot()
+        Dim Loose As Integer
+        Table.Run(Sub()
+                      NewHand()
+                      SetHand(0, 13, Enumerable.Range(1, 13).Select(Function(Face) Tile(Face)).ToArray())
+                      Loose = TheWall(NextLooseTileIndex)
+                      DragLabelIndex = 1
+                      TheTable.LOOSE_lbl.Enabled = True
+                  End Sub)
+        MouseDrag(TheTable.LOOSE_lbl, TheTable.PH01_lbl)
+        MouseDrag(TheTable.LOOSE_lbl, TheTable.Discard_lbl)
+        MouseDrag(TheTable.LOOSE_lbl, TheTable.PH14_lbl)
+        Table.Run(Sub()
+                      Dim Held As Integer() = Enumerable.Range(1, 14).Select(Function(Slot) PlayersHand(0, Slot)).ToArray()
+                      Assert.Equal(13, PlayersHand(0, 0))
+                      Assert.Contains(Tile(1), Held)
+                      Assert.Contains(Loose, Held)
+                      Assert.Equal(143, NextLooseTileIndex)
+                  End Sub)
+    End Sub
+
     <Fact>
     Public Sub ComputerFlowersAndSeasonsGoToTheirSlotsAndAreReplacedFromTheLooseEnd()
         Table.Run(Sub()

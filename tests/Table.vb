@@ -96,6 +96,41 @@ Module Table
         Return GetType(TableTop_form).GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(TheTable, Args)
     End Function
 
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (ByVal Name As IntPtr) As IntPtr
+    Private Declare Sub XCloseDisplay Lib "libX11.so.6" (ByVal Display As IntPtr)
+    Private Declare Sub XFlush Lib "libX11.so.6" (ByVal Display As IntPtr)
+    Private Declare Sub XTestFakeMotionEvent Lib "libXtst.so.6" (ByVal Display As IntPtr, ByVal Screen As Integer, ByVal X As Integer, ByVal Y As Integer, ByVal Delay As ULong)
+    Private Declare Sub XTestFakeButtonEvent Lib "libXtst.so.6" (ByVal Display As IntPtr, ByVal Button As Integer, ByVal Press As Integer, ByVal Delay As ULong)
+
+    ''' <summary>
+    ''' Drags with the mouse through the X server, as a user's hand does: presses on From, moves
+    ''' onto Onto in steps, rests, lets go there, and gives the program a second to take the drop.
+    ''' </summary>
+    Sub MouseDrag(ByVal From As Control, ByVal Onto As Control)
+        Dim Ends(1) As Point
+        Run(Sub()
+                Ends(0) = From.PointToScreen(New Point(From.Width \ 2, From.Height \ 2))
+                Ends(1) = Onto.PointToScreen(New Point(Onto.Width \ 2, Onto.Height \ 2))
+            End Sub)
+        Dim Display As IntPtr = XOpenDisplay(IntPtr.Zero)
+        Dim Pause = Sub(Milliseconds As Integer)
+                        XFlush(Display)
+                        Thread.Sleep(Milliseconds)
+                    End Sub
+        XTestFakeMotionEvent(Display, -1, Ends(0).X, Ends(0).Y, 0)
+        Pause(100)
+        XTestFakeButtonEvent(Display, 1, 1, 0)
+        Pause(100)
+        For Part As Integer = 1 To 10
+            XTestFakeMotionEvent(Display, -1, Ends(0).X + (Ends(1).X - Ends(0).X) * Part \ 10, Ends(0).Y + (Ends(1).Y - Ends(0).Y) * Part \ 10, 0)
+            Pause(100)
+        Next
+        Pause(500)
+        XTestFakeButtonEvent(Display, 1, 0, 0)
+        Pause(1000)
+        XCloseDisplay(Display)
+    End Sub
+
     ''' <summary>
     ''' Waits, on the test's thread, until Check (run on the program's thread) holds.
     ''' </summary>
