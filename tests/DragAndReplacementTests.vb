@@ -49,7 +49,8 @@ Public Class DragAndReplacementTests
         Table.Run(Sub()
                       NewHand()
                       SetHand(0, 13, Enumerable.Range(1, 13).Select(Function(Face) Tile(Face)).ToArray())
-                      Loose = TheWall(NextLooseTileIndex)
+                      Loose = Tile(20)
+                      TheWall(NextLooseTileIndex) = Loose
                       DragLabelIndex = 1
                       TheTable.LOOSE_lbl.Enabled = True
                   End Sub)

@@ -104,7 +104,7 @@ Module Table
 
     ''' <summary>
     ''' Drags with the mouse through the X server, as a user's hand does: presses on From, moves
-    ''' onto Onto in steps, rests, lets go there, and gives the program a second to take the drop.
+    ''' onto Onto in steps, lets go there, and gives the program a second to end the drop.
     ''' </summary>
     Sub MouseDrag(ByVal From As Control, ByVal Onto As Control)
         Dim Ends(1) As Point
@@ -125,8 +125,11 @@ Module Table
             XTestFakeMotionEvent(Display, -1, Ends(0).X + (Ends(1).X - Ends(0).X) * Part \ 10, Ends(0).Y + (Ends(1).Y - Ends(0).Y) * Part \ 10, 0)
             Pause(100)
         Next
-        Pause(500)
+        Pause(300)
         XTestFakeButtonEvent(Display, 1, 0, 0)
+        Pause(100)
+        ' Off the table, so that no tool tip opens while the drop ends and then covers a target.
+        XTestFakeMotionEvent(Display, -1, 0, 0, 0)
         Pause(1000)
         XCloseDisplay(Display)
     End Sub
@@ -156,6 +159,8 @@ Module Table
     ''' A new game's first hand dealt from a shuffled wall, as the game loop and BreakWall set it up.
     ''' </summary>
     Sub NewHand()
+        ' The last hand's score box is put away, as the game loop does at the end of each hand.
+        TheTable.Score_txt.Hide()
         GameCounter = 1
         NewGameReset()
         NewHandReset()
