@@ -698,8 +698,7 @@ Partial Public Class TableTop_form
 
         If DragResults = DragDropEffects.Copy _
                     And DropLabelIndex = PlayersHand(0, 0) + 1 Then
-            Dim DrawTile As Integer = GetNextDrawTile()
-            PlayersHand(0, DropLabelIndex) = DrawTile
+            PlayersHand(0, DropLabelIndex) = GetNextDrawTile()
             ShowHand(0)
         End If
 
