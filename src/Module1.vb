@@ -253,7 +253,7 @@ Module Module1
         Dim TilePict As Bitmap
         Dim numberofpics As Integer
         Dim imageSize As Size
-        Dim strasseKey As String
+        Dim strRootKey As String
         Dim strFilename As String
         Dim strKey As String
         Dim strMe() As String
@@ -275,9 +275,9 @@ Module Module1
         For Each File_Eliments In manifest
             s &= File_Eliments & vbNewLine
             strMe = File_Eliments.Split(CChar("."))
-            ' strasseKey keeps the root of the last resource listed, so every image is assumed to
+            ' strRootKey keeps the root of the last resource listed, so every image is assumed to
             ' share that root.
-            strasseKey = strMe(0)
+            strRootKey = strMe(0)
             strFilename = strMe(1)
             strFilename = strMe(2)
             If strFilename = "jpg" Then
@@ -293,7 +293,7 @@ Module Module1
         For Each Tilenumber In Arr_List
             If Tilenumber Is Nothing = False Then
                 s &= Tilenumber & vbNewLine
-                strKey = strasseKey & "." & Tilenumber & ".jpg"
+                strKey = strRootKey & "." & Tilenumber & ".jpg"
                 myStrm = myAssembly.GetManifestResourceStream(strKey)
                 TilePict = New Bitmap(myStrm)
                 TileImages.ImageSize = imageSize
@@ -313,7 +313,7 @@ Module Module1
         Dim DicePict As Bitmap
         Dim imageSize As Size
         Dim numberofpics As Integer
-        Dim strasseKey As String
+        Dim strRootKey As String
         Dim strFilename As String
         Dim strKey As String
         Dim strMe() As String
@@ -332,7 +332,7 @@ Module Module1
         For Each File_Eliments In manifest
             s &= File_Eliments & vbNewLine
             strMe = File_Eliments.Split(CChar("."))
-            strasseKey = strMe(0)
+            strRootKey = strMe(0)
             strFilename = strMe(1)
             strFilename = strMe(2)
             If strFilename = "bmp" Then
@@ -345,7 +345,7 @@ Module Module1
         For Each Dicenumber In arr_List
             If Dicenumber Is Nothing = False Then
                 s &= Dicenumber & vbNewLine
-                strKey = strasseKey & "." & Dicenumber & ".bmp"
+                strKey = strRootKey & "." & Dicenumber & ".bmp"
                 myStrm = myAssembly.GetManifestResourceStream(strKey)
                 DicePict = New Bitmap(myStrm)
                 DiceImages.ImageSize = imageSize
@@ -361,7 +361,7 @@ Module Module1
         Dim Pagenumber As String
         Dim TPa As String
         Dim numberofpics As Integer
-        Dim strasseKey As String
+        Dim strRootKey As String
         Dim strFilename As String
         Dim strMe() As String
         Dim myStrm As IO.Stream
@@ -379,7 +379,7 @@ Module Module1
         For Each File_Eliments In manifest
             s &= File_Eliments & vbNewLine
             textln = File_Eliments.Split(CChar("."))
-            strasseKey = textln(0)
+            strRootKey = textln(0)
             strFilename = textln(1)
             TPa = textln(2)
             If TPa = "txt" Then
@@ -393,7 +393,7 @@ Module Module1
         For Each Pagenumber In arr_List
             If Pagenumber Is Nothing = False Then
                 s &= Pagenumber & vbNewLine
-                strFilename = strasseKey & "." & Pagenumber & ".txt"
+                strFilename = strRootKey & "." & Pagenumber & ".txt"
                 myStrm = myAssembly.GetManifestResourceStream(strFilename)
                 Dim MyReader As New IO.StreamReader(myStrm)
                 Dim Pagetext As String

@@ -34,7 +34,7 @@ Partial Public Class TableTop_form
         Dim DiscardIndex As Integer
         Dim LooseTileIndex As Integer
         Dim Reply(4) As Integer
-        Dim Playeei As Integer
+        Dim ClaimingPlayer As Integer
         Dim FSTileCount As Integer
         Dim FSTileNumber As Integer
         Dim PlayExit As Boolean
@@ -256,16 +256,16 @@ Partial Public Class TableTop_form
                     DiscardIndex = DiscardPile(NextDiscardTileIndex - 1)
 
                     'create tile list
-                    Playeei = CurrentPlayer
+                    ClaimingPlayer = CurrentPlayer
                     ' This visits the three other seats in turn order, wrapping 3 to 0. For
                     ' example, CurrentPlayer 2 gives seats 3, 0 and 1.
                     For X = 1 To 3
-                        Playeei = Playeei + 1
-                        If Playeei > 3 Then Playeei = 0
+                        ClaimingPlayer = ClaimingPlayer + 1
+                        If ClaimingPlayer > 3 Then ClaimingPlayer = 0
 
                         ' Seat 0 answers through the listbox and PASS button. Seats 1 to 3 answer
                         ' through CheckDiscard.
-                        If Playeei = 0 Then
+                        If ClaimingPlayer = 0 Then
 
                             TheTable.TakeOptions_Listbx.Show()
                             TheTable.TakeOptions_Listbx.Focus()
@@ -351,17 +351,17 @@ Partial Public Class TableTop_form
 
                         Else
                             'end of table PASS btn 
-                            Reply = CheckDiscard(Playeei, DiscardIndex, CurrentPlayer)
+                            Reply = CheckDiscard(ClaimingPlayer, DiscardIndex, CurrentPlayer)
 
-                            ResultsArray(Playeei, 0) = Reply(0) 'reply (if any)
-                            ResultsArray(Playeei, 1) = Reply(1)
-                            ResultsArray(Playeei, 2) = Reply(2)
-                            ResultsArray(Playeei, 3) = Reply(3)
-                            ResultsArray(Playeei, 4) = Reply(4)
+                            ResultsArray(ClaimingPlayer, 0) = Reply(0) 'reply (if any)
+                            ResultsArray(ClaimingPlayer, 1) = Reply(1)
+                            ResultsArray(ClaimingPlayer, 2) = Reply(2)
+                            ResultsArray(ClaimingPlayer, 3) = Reply(3)
+                            ResultsArray(ClaimingPlayer, 4) = Reply(4)
 
                             'show player count replies
-                            PlayerResponse = ReplyStrings(ResultsArray(Playeei, 0))
-                            TheTable.Info_txt.AppendText("Reply(" & Playeei & ")=" & PlayerResponse & vbNewLine)
+                            PlayerResponse = ReplyStrings(ResultsArray(ClaimingPlayer, 0))
+                            TheTable.Info_txt.AppendText("Reply(" & ClaimingPlayer & ")=" & PlayerResponse & vbNewLine)
 
                         End If
                     Next 'x
@@ -405,7 +405,7 @@ Partial Public Class TableTop_form
                     If HowMany = 1 Then
                         For TempPlayer = 0 To 3
                             If ResultsArray(TempPlayer, 0) >= HighIndex Then
-                                Playeei = TempPlayer
+                                ClaimingPlayer = TempPlayer
                             End If
                         Next
                     End If
@@ -417,21 +417,21 @@ Partial Public Class TableTop_form
                         ' example, with CurrentPlayer 1 and seats 0 and 3 tied, seat 3 is kept.
                         Select Case CurrentPlayer
                             Case 0
-                                If ResultsArray(3, 0) >= HighIndex Then Playeei = 3
-                                If ResultsArray(2, 0) >= HighIndex Then Playeei = 2
-                                If ResultsArray(1, 0) >= HighIndex Then Playeei = 1
+                                If ResultsArray(3, 0) >= HighIndex Then ClaimingPlayer = 3
+                                If ResultsArray(2, 0) >= HighIndex Then ClaimingPlayer = 2
+                                If ResultsArray(1, 0) >= HighIndex Then ClaimingPlayer = 1
                             Case 1
-                                If ResultsArray(0, 0) >= HighIndex Then Playeei = 0
-                                If ResultsArray(3, 0) >= HighIndex Then Playeei = 3
-                                If ResultsArray(2, 0) >= HighIndex Then Playeei = 2
+                                If ResultsArray(0, 0) >= HighIndex Then ClaimingPlayer = 0
+                                If ResultsArray(3, 0) >= HighIndex Then ClaimingPlayer = 3
+                                If ResultsArray(2, 0) >= HighIndex Then ClaimingPlayer = 2
                             Case 2
-                                If ResultsArray(1, 0) >= HighIndex Then Playeei = 1
-                                If ResultsArray(0, 0) >= HighIndex Then Playeei = 0
-                                If ResultsArray(3, 0) >= HighIndex Then Playeei = 3
+                                If ResultsArray(1, 0) >= HighIndex Then ClaimingPlayer = 1
+                                If ResultsArray(0, 0) >= HighIndex Then ClaimingPlayer = 0
+                                If ResultsArray(3, 0) >= HighIndex Then ClaimingPlayer = 3
                             Case 3
-                                If ResultsArray(2, 0) >= HighIndex Then Playeei = 2
-                                If ResultsArray(1, 0) >= HighIndex Then Playeei = 1
-                                If ResultsArray(0, 0) >= HighIndex Then Playeei = 0
+                                If ResultsArray(2, 0) >= HighIndex Then ClaimingPlayer = 2
+                                If ResultsArray(1, 0) >= HighIndex Then ClaimingPlayer = 1
+                                If ResultsArray(0, 0) >= HighIndex Then ClaimingPlayer = 0
                         End Select
                     End If
 
@@ -453,7 +453,7 @@ Partial Public Class TableTop_form
                         End If
                     Next
 
-                    PlayerResponse = ReplyStrings(ResultsArray(Playeei, 0))
+                    PlayerResponse = ReplyStrings(ResultsArray(ClaimingPlayer, 0))
                     TheTable.Info_txt.AppendText("Max Reply=" & PlayerResponse & vbNewLine)
 
                     'assumes choice has been made and that ranking HOLDS
@@ -466,7 +466,7 @@ Partial Public Class TableTop_form
                     Else
 
                         '----- REPLIES ------
-                        If Playeei = 0 Then 'take discard and compare others
+                        If ClaimingPlayer = 0 Then 'take discard and compare others
 
                             ' This saves the discarder so an invalid claim can give the turn back.
                             TempPlayer = CurrentPlayer
@@ -630,7 +630,7 @@ HUSelf:
 SOMEONEELSE:    'somebody else took the discard
 
                 'player taking tile is current player, if pass then next player
-                CurrentPlayer = Playeei
+                CurrentPlayer = ClaimingPlayer
 
                 'takes discard if not a pass reply
                 'to simplify add tile to playersHand array, then resort and remove (or add) kong

@@ -7,7 +7,7 @@ Partial Public Class TableTop_form
 
 #End Region
 
-    Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Sub TableTop_form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Seat 0 is the human player, named from the text box. Seats 1 to 3 get fixed names.
         PlayersName(0) = TheTable.PlayersName_txtbx.Text
