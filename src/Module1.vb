@@ -251,7 +251,6 @@ Module Module1
     Public Sub LoadTileImages()
         Dim Tilenumber As String = ""
         Dim TilePict As Bitmap
-        Dim numberofpics As Integer
         Dim imageSize As Size
         Dim strRootKey As String
         Dim strFilename As String
@@ -312,7 +311,6 @@ Module Module1
         Dim manifest() As String
         Dim DicePict As Bitmap
         Dim imageSize As Size
-        Dim numberofpics As Integer
         Dim strRootKey As String
         Dim strFilename As String
         Dim strKey As String
@@ -360,10 +358,8 @@ Module Module1
     Public Sub LoadHelpTextPages()
         Dim Pagenumber As String
         Dim TPa As String
-        Dim numberofpics As Integer
         Dim strRootKey As String
         Dim strFilename As String
-        Dim strMe() As String
         Dim myStrm As IO.Stream
         Dim myAssembly As System.Reflection.Assembly
         Dim i As Integer
@@ -1495,11 +1491,10 @@ Module Module1
     ''' replacements bring in more of them. Returns the number of tiles replaced.
     ''' </summary>
     Function ReplacementTileCheck(ByVal ThisRack As Integer) As Integer
-        Dim FHt, LFt, DTile As Integer
+        Dim FHt, DTile As Integer
         Dim RCount As Integer
         Dim BTile, DtCnt As Integer
-        Dim p, r, NoF As Integer
-        Dim AName As Label
+        Dim p As Integer
         Dim DoneListFlag As Boolean = False
         ReplacementTileCheck = 0
         RCount = 0
@@ -1631,22 +1626,16 @@ Module Module1
     ''' is being checked.
     ''' </summary>
     Function CheckHand(ByVal ToPlayer As Integer, ByVal DTile As Integer, ByVal FromPlayer As Integer) As Integer()
-        Dim DrwLtr, DrwDTile, MovLtr, MovDTile As Integer           'Draw/Move Letters/Tiles
-        Dim DrwFlag, MovFlag, GreenFlag As Boolean                  'Draw/Move Letters/Tiles
-        Dim PromptType As String
+        Dim DrwLtr, DrwDTile, MovDTile As Integer           'Draw/Move Letters/Tiles
+        Dim DrwFlag, MovFlag As Boolean                  'Draw/Move Letters/Tiles
         Dim PGType As Integer
         Dim Pair_Cnt As Integer
         Dim Kong_Cnt As Integer
         Dim Pung_Cnt As Integer
-        Dim DisChow_Cnt As Integer
         Dim Chow_Cnt As Integer
-        Dim ChowLoc1, ChowLoc2, ChowLoc3 As Integer
         Dim ChowFlag As Boolean
         Dim GrpCnt As Integer
-        Dim DiscardOnly, CC As String
         Dim MMin As Integer
-        Dim DefDTile As Integer
-        Dim AddKongFlag As Boolean
         Dim MatchCnt As Integer
         Dim RWeight As Integer
         Dim [ME] As Integer
@@ -1655,7 +1644,7 @@ Module Module1
         Dim TpkLoc As Integer
         Dim Miscnt As Integer
         Dim SeqCnt As Integer
-        Dim tc, TCode As String
+        Dim tc As String
         Dim p As Integer
         Dim ThisHand(4) As Integer
         Dim LocHand() As String
@@ -2364,8 +2353,8 @@ Module Module1
     ''' for a pair. The rest of the group is left to the player.
     ''' </summary>
     Sub UseDiscard(ByVal Reply As Integer)
-        Dim DTile, DefTile, TpkTile As Integer
-        Dim p, HRetAll As Integer
+        Dim DTile, TpkTile As Integer
+        Dim p As Integer
         DTile = DiscardPile(NextDiscardTileIndex - 1)    'Get Tile for Pile
         DragDiscardFromPile(0, DTile)               'Take Tile into Hand
         Select Case Reply                           'Place Dummies in Hand
@@ -2514,11 +2503,9 @@ Module Module1
     ''' seven pairs.
     ''' </summary>
     Sub ScoreHand_Winner(ByVal TPlayer As Integer)
-        Dim x As Integer
         Dim pcnt As Integer
         Dim ccnt As Integer
         Dim kcnt As Integer
-        Dim Ppum As Integer
         pcnt = SetPungs(TPlayer)
         ccnt = SetChows(TPlayer)
         kcnt = SetPairs(TPlayer)
@@ -2634,7 +2621,7 @@ Module Module1
                 For fcnt = 1 To 7               'Loop=0
                     TXlocp = PlayersGroups(Hand, fcnt)
                     If TXlocp = "" Then         'Did Evaluation Use Pair
-                        Dim TileCode, NbTile, NeTile As Integer
+                        Dim NbTile, NeTile As Integer
                         NbTile = PlayersHand(Hand, KRPtnum)
                         NeTile = PlayersHand(Hand, KRPtnum + 1)
                         TXlocp = "PAIR" & HonorsTypeCode(NbTile, Hand)
@@ -2675,7 +2662,7 @@ Module Module1
     ''' Returns the start slots of three consecutive same-suit faces, at most four of them.
     ''' </summary>
     Function FindChows(ByVal Hand As Integer) As Integer()
-        Dim cn, HT, CardsInHand As Integer
+        Dim cn, CardsInHand As Integer
         Dim Chows As Integer
         Dim T1S, T2S, T3S As Integer
         Dim T1I, T2I, T3I As Integer
@@ -2772,7 +2759,7 @@ Module Module1
     ''' Always includes slot N+1 in the search.
     ''' </summary>
     Function FindPungs(ByVal Hand As Integer) As Integer()
-        Dim cn, CardsInHand, Pungs, HT As Integer
+        Dim cn, CardsInHand, Pungs As Integer
         Dim T1, T2, T3 As Integer
         Dim TileHand(14), TileArray() As Integer
         ReDim TileArray(4)
@@ -2801,7 +2788,7 @@ Module Module1
         Dim cn As Integer
         Dim ParTile1, ParTile2, ParTile3 As Label
         Dim TXlocp As String
-        Dim fcnt, Pung_Num, Pungs As Integer
+        Dim fcnt, Pungs As Integer
         Dim ThisArray(4) As Integer
         Pungs = 0
         ThisArray = FindPungs(Hand)
@@ -3049,7 +3036,6 @@ Module Module1
     Friend Sub WriteCFGfile()
         Dim CFGinfo As String
         Dim SW As New System.IO.StreamWriter(CFGfilename)
-        Dim studentName As String
         SW.WriteLine("Zenrodor's 1924 Mandarin Mah Jong Configuration File")
         SW.WriteLine("File Date :" & Now.ToString())
         SW.WriteLine()
@@ -3100,7 +3086,6 @@ Module Module1
         ' Reads each value by line position, taking the text after the first colon. A missing line
         ' or a non-numeric value throws.
         Dim Cfgtrash, cvaluestr As String
-        Dim tstg As String
         Dim knownClr As System.Drawing.KnownColor
         Dim convClr As System.Drawing.Color
         Dim comArrs() As String
@@ -3164,7 +3149,6 @@ Module Module1
         convClr = Color.FromKnownColor(knownClr)
         RackNColor1 = convClr
 
-        Dim C1aa As String
         Cfgtrash = SR.ReadLine
         comArrs = Cfgtrash.Split(":")
         TmpStr = comArrs(1)

@@ -4,7 +4,6 @@ Imports System.Drawing
 Imports System.Windows.Forms
 Imports System.Drawing.Printing
 Imports System.ComponentModel
-Imports Stdole
 Imports System.Diagnostics
 Imports System.Media
 Imports System.Drawing.Drawing2D

@@ -7,7 +7,7 @@ Partial Public Class TableTop_form
 
   Private Sub PayPoints()
     'Assume everyone bets double the points when you lose to someone
-    Dim EastPays, SouthPays, WestPays, NorthPays, EastGets, SouthGets, WestGets, NorthGets As Integer
+    Dim EastPays, SouthPays, WestPays, EastGets, SouthGets, WestGets As Integer
     'Reference to the score display text box
     Dim ScoreBox As TextBox
     ScoreBox = TheTable.Score_txt

@@ -478,7 +478,7 @@ Partial Public Class TableTop_form
         Dim PH_lbl As Label
         Dim LabelTag, HonorsType, NewTag As String
         Dim FirstTile, UnitCount, X As Integer
-        Dim TileSubIndex, NextSubIndex As Integer
+        Dim NextSubIndex As Integer
         Dim Newhand, ExposedTileCount As Integer
         Dim RackGroupBox As GroupBox = Nothing
         Dim TestHand(3) As Integer
@@ -645,7 +645,7 @@ Partial Public Class TableTop_form
 
         Dim PH_lbl As Label
         Dim LabelTag, HonorsType As String
-        Dim UnitCount, X, TileSubIndex As Integer
+        Dim X, TileSubIndex As Integer
         Dim I, J As Integer
         Dim RackGroupBox As GroupBox = Nothing
         Dim TestHand(2) As Integer
