@@ -1429,7 +1429,7 @@ Module Module1
             ElseIf PlayersWind(Rack.North) = Wind.East Then
                 TReply = CheckDraw(Rack.North, -1)
             End If
-            If TReply(0) = 15 Then
+            If TReply(0) = HandReply.SW_DealtHand Then
                 SicWooOnDeal = True
                 CurrentPlayer = EastWindPlayer
                 TheTable.Info_txt.AppendText("East SW on Deal!" & vbNewLine)

@@ -228,7 +228,7 @@ Partial Public Class TableTop_form
                 End If
 
                 'if player wins instantly starts round go right to scoring
-                If Reply(0) = 6 Or Reply(0) = 15 Then
+                If Reply(0) = HandReply.DealtKong Or Reply(0) = HandReply.SW_DealtHand Then
                     GoTo HANDLEREPLY
                 End If
 

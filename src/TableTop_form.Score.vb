@@ -172,7 +172,7 @@ ScoreHands:
             For GroupIndex = 1 To 7 ' Go through 7 Groups
                 PlayerCounted(GroupIndex) = True
                 GroupCount += 1
-                GroupString = CStr(PlayersGroups(I, GroupIndex))
+                GroupString = PlayersGroups(I, GroupIndex)
                 ' Suit and green flags are copied per slot so the checks after the loop can read
                 ' them.
                 GroupSuit(GroupIndex) = PlayersGroupsSuits(I, GroupIndex)

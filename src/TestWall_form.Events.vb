@@ -50,7 +50,7 @@ Partial Public Class TestWall_form
         ' The clicked tile's position comes from its TabIndex plus one, so TabIndex 0 is position
         ' 1. This must agree with the Controls(144 - position) lookup used for drawing, or a swap
         ' repaints labels other than the ones clicked.
-        Dim Number As Integer = CType(CType(sender, Label).TabIndex + 1, Integer)
+        Dim Number As Integer = CType(sender, Label).TabIndex + 1
 
         If RadioButton1.Checked = True Then
             ' Refuses to pick the tile already held as the second choice, so a swap always
