@@ -401,7 +401,8 @@ Module Module1
         Next
     End Sub
     ''' <summary>
-    ''' Redraws the 40 slots of rack 0 from PlayersHand; label p-1 shows slot p.
+    ''' Redraws the 40 slots of rack 0 from PlayersHand; label p-1 shows slot p. The concealed
+    ''' tiles are first packed from slot 1, whichever empty slot a tile was let go on.
     ''' </summary>
     Friend Sub UpdatePlayersRack()
         Dim p, N As Integer
@@ -409,6 +410,9 @@ Module Module1
         Dim myTile As Image
         Dim eGroup As String
         Dim AName As Label
+        For p = 13 To 1 Step -1
+            If PlayersHand(Rack.East, p) = 0 Then ShiftTilesLeft(Rack.East, p)
+        Next
         If TheTable.Sort_ckbx.Checked = True Then SortHand(0)
         For p = 1 To 40
             N = PlayersHand(Rack.East, p)
@@ -1536,11 +1540,12 @@ Module Module1
                         TheTable.FSLabels_timer.Enabled = False
                         FSTilePlacedFlag = False
                         If RoundOverFlag Then Return ReplacementTileCheck
-                        TheTable.LOOSE_lbl.Enabled = True
                         TheTable.Label_timer.Enabled = True
                         TheTable.Label_timer.Start()
-                        ' Waits until the player has taken the loose tile into slot FHt.
+                        ' Waits until the player has taken the loose tile into slot FHt. LOOSE stays
+                        ' lit until then, so each flower already placed gets its loose tile.
                         While PlayersHand(ThisRack, FHt) <= 0
+                            TheTable.LOOSE_lbl.Enabled = True
                             Application.DoEvents()
                             If RoundOverFlag = True Then Exit While
                         End While

@@ -41,28 +41,61 @@ Public Class DragAndReplacementTests
 
     ''' <summary>
     ''' The loose tile dragged with the mouse stays on the wall when let go on a slot in use, after a
-    ''' rack drag, or on the discard area, and goes into an empty slot.
+    ''' rack drag, or on the discard area, and goes into an empty slot. Let go on a later empty slot,
+    ''' with the sort box off, it still joins the concealed tiles packed from slot 1.
     ''' </summary>
     <Fact>
     Public Sub LooseTileGoesOnlyIntoAnEmptySlot()
         Dim Loose As Integer
         Table.Run(Sub()
                       NewHand()
-                      SetHand(0, 13, Enumerable.Range(1, 13).Select(Function(Face) Tile(Face)).ToArray())
+                      SetHand(0, 13, Enumerable.Range(1, 12).Select(Function(Face) Tile(Face)).ToArray())
                       Loose = Tile(20)
                       TheWall(NextLooseTileIndex) = Loose
                       DragLabelIndex = 1
+                      TheTable.Sort_ckbx.Checked = False
                       TheTable.LOOSE_lbl.Enabled = True
                   End Sub)
         MouseDrag(TheTable.LOOSE_lbl, TheTable.PH01_lbl)
         MouseDrag(TheTable.LOOSE_lbl, TheTable.Discard_lbl)
         MouseDrag(TheTable.LOOSE_lbl, TheTable.PH14_lbl)
         Table.Run(Sub()
+                      TheTable.Sort_ckbx.Checked = True
                       Dim Held As Integer() = Enumerable.Range(1, 14).Select(Function(Slot) PlayersHand(0, Slot)).ToArray()
                       Assert.Equal(13, PlayersHand(0, 0))
-                      Assert.Contains(Tile(1), Held)
-                      Assert.Contains(Loose, Held)
+                      Assert.Equal(Tile(1), Held(0))
+                      Assert.Equal(Loose, Held(12))
+                      Assert.Equal(0, Held(13))
                       Assert.Equal(143, NextLooseTileIndex)
+                  End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' At the deal the player puts both flowers on the platform before taking any loose tile; the
+    ''' replacement then offers one loose tile for each and ends with the full hand.
+    ''' </summary>
+    <Fact>
+    Public Sub PlayersFlowersPlacedTogetherAreEachReplaced()
+        Dim Held As Integer
+        Table.Run(Sub()
+                      NewHand()
+                      Held = If(EastWindPlayer = 0, 14, 13)
+                      SetHand(0, 13, Enumerable.Range(1, Held - 2).Select(Function(Face) Tile(Face)).Concat({137, 141}).ToArray())
+                      TheWall(NextLooseTileIndex) = Tile(20)
+                      TheWall(NextLooseTileIndex - 1) = Tile(21)
+                      RoundOverFlag = False
+                  End Sub)
+        Dim Done As Threading.WaitHandle = Table.Post(Sub() ReplacementTileCheck(0))
+        MouseDrag(EastRack.Controls.Item(Held - 1), TheTable.PH33_lbl)
+        MouseDrag(EastRack.Controls.Item(Held - 2), TheTable.PH34_lbl)
+        MouseDrag(TheTable.LOOSE_lbl, EastRack.Controls.Item(Held - 2))
+        MouseDrag(TheTable.LOOSE_lbl, EastRack.Controls.Item(Held - 1))
+        Assert.True(Done.WaitOne(20000))
+        Table.Run(Sub()
+                      RoundOverFlag = True
+                      Assert.Equal(142, NextLooseTileIndex)
+                      Assert.Equal({141, 137}, {PlayersHand(0, 33), PlayersHand(0, 34)})
+                      Assert.Equal(Held, Enumerable.Range(1, 14).Count(Function(Slot) PlayersHand(0, Slot) > 0 And PlayersHand(0, Slot) < 137))
                   End Sub)
     End Sub
 
